@@ -6,8 +6,8 @@ Public Class Form1
 
         Dim Speaker
         Speaker = CreateObject("SAPI.spvoice")
-        ' Speak uses synchronous default flags, so the form freezes until speech finishes.
-        Speaker.Speak(TextBox.Text)
+        ' SVSFlagsAsync (1): speak in the background, so the form stays responsive.
+        Speaker.Speak(TextBox.Text, 1)
 
     End Sub
 
